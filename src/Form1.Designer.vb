@@ -40,6 +40,7 @@ Partial Class Form1
         '
         'lbprimary
         '
+        Me.lbprimary.AutoSize = True
         Me.lbprimary.Location = New System.Drawing.Point(12, 15)
         Me.lbprimary.Name = "lbprimary"
         Me.lbprimary.Size = New System.Drawing.Size(100, 15)
@@ -55,6 +56,7 @@ Partial Class Form1
         '
         'lbsecondary
         '
+        Me.lbsecondary.AutoSize = True
         Me.lbsecondary.Location = New System.Drawing.Point(12, 44)
         Me.lbsecondary.Name = "lbsecondary"
         Me.lbsecondary.Size = New System.Drawing.Size(100, 15)
@@ -70,6 +72,7 @@ Partial Class Form1
         '
         'lbiplocal
         '
+        Me.lbiplocal.AutoSize = True
         Me.lbiplocal.Location = New System.Drawing.Point(12, 73)
         Me.lbiplocal.Name = "lbiplocal"
         Me.lbiplocal.Size = New System.Drawing.Size(100, 15)
@@ -78,6 +81,7 @@ Partial Class Form1
         '
         'lblocalip
         '
+        Me.lblocalip.AutoSize = True
         Me.lblocalip.Location = New System.Drawing.Point(120, 73)
         Me.lblocalip.Name = "lblocalip"
         Me.lblocalip.Size = New System.Drawing.Size(180, 15)
@@ -86,6 +90,7 @@ Partial Class Form1
         '
         'lbippublic
         '
+        Me.lbippublic.AutoSize = True
         Me.lbippublic.Location = New System.Drawing.Point(12, 96)
         Me.lbippublic.Name = "lbippublic"
         Me.lbippublic.Size = New System.Drawing.Size(100, 15)
@@ -94,6 +99,7 @@ Partial Class Form1
         '
         'lbpublicip
         '
+        Me.lbpublicip.AutoSize = True
         Me.lbpublicip.Location = New System.Drawing.Point(120, 96)
         Me.lbpublicip.Name = "lbpublicip"
         Me.lbpublicip.Size = New System.Drawing.Size(180, 15)
@@ -102,6 +108,7 @@ Partial Class Form1
         '
         'lblanguage
         '
+        Me.lblanguage.AutoSize = True
         Me.lblanguage.Location = New System.Drawing.Point(12, 124)
         Me.lblanguage.Name = "lblanguage"
         Me.lblanguage.Size = New System.Drawing.Size(100, 15)
@@ -147,6 +154,7 @@ Partial Class Form1
         '
         'lbabout
         '
+        Me.lbabout.AutoSize = True
         Me.lbabout.Location = New System.Drawing.Point(12, 215)
         Me.lbabout.Name = "lbabout"
         Me.lbabout.Size = New System.Drawing.Size(100, 15)
