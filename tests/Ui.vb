@@ -48,9 +48,16 @@ Friend Module Ui
     End Function
 
     ' Clicks a control the way a user does, for controls without PerformClick.
-    Sub Click(control As Control, Optional args As EventArgs = Nothing)
-        Dim handler As String = If(TypeOf control Is LinkLabel, "OnLinkClicked", "OnClick")
-        If args Is Nothing Then args = If(TypeOf control Is LinkLabel, New LinkLabelLinkClickedEventArgs(DirectCast(control, LinkLabel).Links(0)), EventArgs.Empty)
+    Sub Click(control As Control)
+        Dim link As LinkLabel = TryCast(control, LinkLabel)
+        If link IsNot Nothing Then
+            Invoke(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
+        Else
+            Invoke(control, "OnClick", EventArgs.Empty)
+        End If
+    End Sub
+
+    Private Sub Invoke(control As Control, handler As String, args As EventArgs)
         control.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {args})
     End Sub
 
