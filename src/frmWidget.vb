@@ -33,9 +33,9 @@ Public Class frmWidget
 
         ' Positions the window at the top-right corner of the primary screen
         Dim screenWorkingArea As Rectangle = Screen.PrimaryScreen.WorkingArea
-        ' Uses the working area width, not Right, plus a 10 px margin. A 1920-wide area and a 350
-        ' px form give x = 1560.
-        Me.Location = New Point(screenWorkingArea.Width - Me.Width - 10, 10) ' add offset, optional 
+        ' Uses the working area's Right and Top, so a taskbar on the left or top is kept clear, plus a
+        ' 10 px margin. An area from 0 to 1920 and a 350 px form give x = 1560.
+        Me.Location = New Point(screenWorkingArea.Right - Me.Width - 10, screenWorkingArea.Top + 10) ' add offset, optional 
 
         'load local ip and public ip
         Form1.LoadSettings()
@@ -73,10 +73,10 @@ Public Class frmWidget
 
                 If reply.Status = IPStatus.Success Then
                     output = "OK [" & Now.ToString("HH:mm:ss") & "] Reply from " & reply.Address.ToString() & " time=" & reply.RoundtripTime.ToString() & "ms"
-                    Label7.ForeColor = Color.Blue
+                    Label7.BeginInvoke(New MethodInvoker(Sub() Label7.ForeColor = Color.Blue))
                 Else
                     output = "BAD [" & Now.ToString("HH:mm:ss") & "] Request failed: " & reply.Status.ToString()
-                    Label7.ForeColor = Color.Red
+                    Label7.BeginInvoke(New MethodInvoker(Sub() Label7.ForeColor = Color.Red))
                 End If
                 UpdateTextBox(output)
             Catch ex As Exception
@@ -85,13 +85,15 @@ Public Class frmWidget
 
             Thread.Sleep(1000) ' Wait 1 second
         End While
+        pingSender.Dispose()
     End Sub
 
     Private Sub UpdateTextBox(ByVal text As String)
-        ' Use Invoke to safely update the UI thread
+        ' Use BeginInvoke to safely update the UI thread
         If Label7.InvokeRequired Then
-            ' Invoke blocks the ping thread until the UI thread has set the text.
-            Label7.Invoke(New MethodInvoker(Sub() UpdateTextBox(text)))
+            ' BeginInvoke hands the text to the UI thread without waiting, so a close that is joining
+            ' the ping thread does not wait on a thread that waits on it.
+            Label7.BeginInvoke(New MethodInvoker(Sub() UpdateTextBox(text)))
         Else
             Label7.Text = text
         End If
