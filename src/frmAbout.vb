@@ -7,7 +7,7 @@ Public Class frmAbout
 
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lbhelp.LinkClicked
+    Private Sub lbhelp_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lbhelp.LinkClicked
         Try
             ' The order of Form1's ComboBox3 (0 no suffix, 1 _id, 2 _cn, 3 _th, 4 _vn) must match
             ' here, in the licence handler and in Load. Any other index, including -1 when nothing
@@ -16,15 +16,15 @@ Public Class frmAbout
                 ' Process.Start passes the .txt path to the shell, which opens it with the program
                 ' associated with that extension. A missing file throws, and the Catch below shows
                 ' the message.
-                Process.Start(System.IO.Path.Combine(Application.StartupPath, ("help.txt")))
+                Process.Start(System.IO.Path.Combine(Application.StartupPath, "help.txt"))
             ElseIf Form1.ComboBox3.SelectedIndex = 1 Then
-                Process.Start(System.IO.Path.Combine(Application.StartupPath, ("help_id.txt")))
+                Process.Start(System.IO.Path.Combine(Application.StartupPath, "help_id.txt"))
             ElseIf Form1.ComboBox3.SelectedIndex = 2 Then
-                Process.Start(System.IO.Path.Combine(Application.StartupPath, ("help_cn.txt")))
+                Process.Start(System.IO.Path.Combine(Application.StartupPath, "help_cn.txt"))
             ElseIf Form1.ComboBox3.SelectedIndex = 3 Then
-                Process.Start(System.IO.Path.Combine(Application.StartupPath, ("help_th.txt")))
+                Process.Start(System.IO.Path.Combine(Application.StartupPath, "help_th.txt"))
             ElseIf Form1.ComboBox3.SelectedIndex = 4 Then
-                Process.Start(System.IO.Path.Combine(Application.StartupPath, ("help_vn.txt")))
+                Process.Start(System.IO.Path.Combine(Application.StartupPath, "help_vn.txt"))
             End If
 
         Catch ex As Exception
@@ -37,15 +37,15 @@ Public Class frmAbout
         Try
             ' Uses the same index-to-suffix mapping as the help link, so keep the two in step.
             If Form1.ComboBox3.SelectedIndex = 0 Then
-                Process.Start(System.IO.Path.Combine(Application.StartupPath, ("license.txt")))
+                Process.Start(System.IO.Path.Combine(Application.StartupPath, "license.txt"))
             ElseIf Form1.ComboBox3.SelectedIndex = 1 Then
-                Process.Start(System.IO.Path.Combine(Application.StartupPath, ("license_id.txt")))
+                Process.Start(System.IO.Path.Combine(Application.StartupPath, "license_id.txt"))
             ElseIf Form1.ComboBox3.SelectedIndex = 2 Then
-                Process.Start(System.IO.Path.Combine(Application.StartupPath, ("license_cn.txt")))
+                Process.Start(System.IO.Path.Combine(Application.StartupPath, "license_cn.txt"))
             ElseIf Form1.ComboBox3.SelectedIndex = 3 Then
-                Process.Start(System.IO.Path.Combine(Application.StartupPath, ("license_th.txt")))
+                Process.Start(System.IO.Path.Combine(Application.StartupPath, "license_th.txt"))
             ElseIf Form1.ComboBox3.SelectedIndex = 4 Then
-                Process.Start(System.IO.Path.Combine(Application.StartupPath, ("license_vn.txt")))
+                Process.Start(System.IO.Path.Combine(Application.StartupPath, "license_vn.txt"))
             End If
 
 
