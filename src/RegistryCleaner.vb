@@ -14,8 +14,7 @@ Public Class RegistryCleaner
           ' Opened read-only just to test that it exists; closed here so the delete can reopen it
           ' writable.
           subkey.Close()
-          Dim tmp = lang.c001 & vbNewLine & vbNewLine & lang.c002
-          Dim dr As DialogResult = MessageBox.Show(tmp, lang.c003, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+          Dim dr As DialogResult = MessageBox.Show(lang.c001 & vbNewLine & vbNewLine & lang.c002, lang.c003, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
           If dr = Windows.Forms.DialogResult.Yes Then
             DeleteSubKeyRecursively(Microsoft.Win32.Registry.CurrentUser, subKeyName)
             MessageBox.Show(lang.c004, lang.msgsucces, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -34,8 +33,7 @@ Public Class RegistryCleaner
         Dim subkey As RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(subKeyName, False)
         If Not subkey Is Nothing Then
           subkey.Close()
-          Dim tmp = lang.c001 & vbNewLine & vbNewLine & lang.c002
-          Dim dr As DialogResult = MessageBox.Show(tmp, lang.c003, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+          Dim dr As DialogResult = MessageBox.Show(lang.c001 & vbNewLine & vbNewLine & lang.c002, lang.c003, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
           If dr = Windows.Forms.DialogResult.Yes Then
             DeleteSubKeyRecursively(Microsoft.Win32.Registry.LocalMachine, subKeyName)
             MessageBox.Show(lang.c004, lang.msgsucces, MessageBoxButtons.OK, MessageBoxIcon.Information)

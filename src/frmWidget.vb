@@ -35,7 +35,7 @@ Public Class frmWidget
         Dim screenWorkingArea As Rectangle = Screen.PrimaryScreen.WorkingArea
         ' Uses the working area's Right and Top, so a taskbar on the left or top is kept clear, plus a
         ' 10 px margin. An area from 0 to 1920 and a 350 px form give x = 1560.
-        Me.Location = New Point(screenWorkingArea.Right - Me.Width - 10, screenWorkingArea.Top + 10) ' add offset, optional 
+        Me.Location = New Point(screenWorkingArea.Right - Me.Width - 10, screenWorkingArea.Top + 10)
 
         'load local ip and public ip
         Form1.LoadSettings()
